@@ -1,0 +1,55 @@
+Partial Class start
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents Line7_4 As System.Windows.Forms.CheckBox
+    Private WithEvents Line7_3 As System.Windows.Forms.CheckBox
+    Private WithEvents Line7_2 As System.Windows.Forms.CheckBox
+    Private WithEvents Line7_1 As System.Windows.Forms.CheckBox
+    Private WithEvents Line6_5 As System.Windows.Forms.CheckBox
+    Private WithEvents Line6_4 As System.Windows.Forms.CheckBox
+    Private WithEvents Line6_3 As System.Windows.Forms.CheckBox
+    Private WithEvents Line6_2 As System.Windows.Forms.CheckBox
+    Private WithEvents Line6_1 As System.Windows.Forms.CheckBox
+    Private WithEvents Line5_5 As System.Windows.Forms.CheckBox
+    Private WithEvents Line5_4 As System.Windows.Forms.CheckBox
+    Private WithEvents Line5_3 As System.Windows.Forms.CheckBox
+    Private WithEvents Line5_2 As System.Windows.Forms.CheckBox
+    Private WithEvents Line5_1 As System.Windows.Forms.CheckBox
+    Private WithEvents Line4_5 As System.Windows.Forms.CheckBox
+    Private WithEvents Line4_4 As System.Windows.Forms.CheckBox
+    Private WithEvents Line4_3 As System.Windows.Forms.CheckBox
+    Private WithEvents Line4_2 As System.Windows.Forms.CheckBox
+    Private WithEvents Line4_1 As System.Windows.Forms.CheckBox
+    Private WithEvents Line3_5 As System.Windows.Forms.CheckBox
+    Private WithEvents Line3_4 As System.Windows.Forms.CheckBox
+    Private WithEvents Line3_3 As System.Windows.Forms.CheckBox
+    Private WithEvents Line3_2 As System.Windows.Forms.CheckBox
+    Private WithEvents Line3_1 As System.Windows.Forms.CheckBox
+    Private WithEvents Line2_5 As System.Windows.Forms.CheckBox
+    Private WithEvents Line2_4 As System.Windows.Forms.CheckBox
+    Private WithEvents Line2_3 As System.Windows.Forms.CheckBox
+    Private WithEvents Line2_2 As System.Windows.Forms.CheckBox
+    Private WithEvents Line2_1 As System.Windows.Forms.CheckBox
+    Private WithEvents Line1_5 As System.Windows.Forms.CheckBox
+    Private WithEvents Line1_4 As System.Windows.Forms.CheckBox
+    Private WithEvents Line1_3 As System.Windows.Forms.CheckBox
+    Private WithEvents Line1_2 As System.Windows.Forms.CheckBox
+    Private WithEvents Line1_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents sendpage As System.Windows.Forms.TabPage
+    Private WithEvents CMD_EDIT As System.Windows.Forms.TextBox
+    Private WithEvents ascii_edit As System.Windows.Forms.TextBox
+    Private WithEvents CMD_Clear As System.Windows.Forms.Button
+    Private WithEvents CMD_Send As System.Windows.Forms.Button
+    Private WithEvents M_Hex As System.Windows.Forms.RadioButton
+    Private WithEvents M_Ascii As System.Windows.Forms.RadioButton
+    Friend WithEvents isppage As System.Windows.Forms.TabPage
+    Private WithEvents percent_bar As System.Windows.Forms.ProgressBar
+    Private WithEvents file_route As System.Windows.Forms.TextBox
+    Private WithEvents load_btn As System.Windows.Forms.Button
+    Private WithEvents up_btn As System.Windows.Forms.Button
+    Friend WithEvents MSR As System.Windows.Forms.TabPage
+    Friend WithEvents MSRTestBlock As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonMSRclear As System.Windows.Forms.Button
+    Friend WithEvents ComboBox_VFDDevice As System.Windows.Forms.ComboBox
+    Friend WithEvents Label_VFDDevice As System.Windows.Forms.Label
+End Class
