@@ -9,7 +9,7 @@ Partial Public Class start
 
     Private Sub start_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim mystring As String
-        mystring = System.Environment.CurrentDirectory() + "\XML File"
+        mystring = System.IO.Path.Combine(System.Environment.CurrentDirectory(), "XML File")
         Dim file As String
         Dim ini As Integer
 
@@ -21,7 +21,7 @@ Partial Public Class start
             versionInfo = ""
             line = ""
             Dim Objsr As New System.IO.StreamReader( _
-                        System.Environment.CurrentDirectory + "\Version.ini", System.Text.Encoding.Default)
+                        System.IO.Path.Combine(System.Environment.CurrentDirectory, "Version.ini"), System.Text.Encoding.Default)
             Do While Not Objsr.EndOfStream
                 versionInfo = versionInfo + Objsr.ReadLine() + vbNewLine
             Loop
@@ -41,7 +41,7 @@ Partial Public Class start
                 Dim strHead(2) As String
                 ' The part after the folder name is the entry's display name; for example,
                 ' "...\XML File\ModelA" gives "ModelA".
-                strHead = Split(file, "XML File\")
+                strHead = Split(file, "XML File" & System.IO.Path.DirectorySeparatorChar)
 
                 XmlView.Items.Add(strHead(1))
                 ' ini always equals the current count, so this appends and keeps ArrXMLFILE
@@ -55,7 +55,7 @@ Partial Public Class start
         End Try
 
         Dim path As String = System.Environment.CurrentDirectory()
-        Dim fin As New FileInfo(path + "\Initial.xml")
+        Dim fin As New FileInfo(System.IO.Path.Combine(path, "Initial.xml"))
         If (fin.Exists) Then
             LoadXML()
         Else
@@ -146,6 +146,12 @@ Partial Public Class start
     ''' the Add calls. A value that matches no branch leaves that page as it was.
     ''' </summary>
     Public Sub detemin_mechine()
+        ' The profile fields are decoded from whole zero-filled buffers. Windows ends a control's
+        ' text at its first NUL; each field is cut there too, so it reads and shows alike everywhere.
+        For Each field As Label In New Label() {Label15, IOName, Doutput, Dinput, IO_TYPE, FCashdrw, Label13, Hchip, Fwatch, _
+                Vlab1, Vlab2, Vlab3, Vlab4, Vlab5, Vlab6, Vlab7, Vlab8, Vlab9, T_CPU1, T_CPU2, T_CPU3, FAN1, FAN2}
+            field.Text = field.Text.Split(ChrW(0))(0)
+        Next
         ' SMBUS_Page is removed here and never added back.
         Page.TabPages.Remove(SMBUS_Page)
         Page.TabPages.Remove(SBSBattery)
@@ -569,13 +575,13 @@ Partial Public Class start
             Exit Sub
         End If
         Dim route As String
-        route = ArrXMLFILE.Item(SelectIndex) + "\Initial.xml"
+        route = Path.Combine(ArrXMLFILE.Item(SelectIndex), "Initial.xml")
         Dim dir_select = System.Environment.CurrentDirectory()
         'Copy file to current path
         Dim foi As New FileInfo(route)
         ' Overwrite is on, so the selected model's Initial.xml replaces the one in the working
         ' folder. That copy is the file start_Load checks for on the next launch.
-        foi.CopyTo(dir_select + "\Initial.xml", True)
+        foi.CopyTo(Path.Combine(dir_select, "Initial.xml"), True)
 
         ' VB array bounds are inclusive, so this buffer holds 101 bytes (indices 0 to 100).
         Dim ByteRead(100) As Byte

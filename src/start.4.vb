@@ -402,6 +402,10 @@ Partial Public Class start
     End Property
 
 
+    Private Enum Action
+        UpdateReaderState
+    End Enum
+
     Private Delegate Sub SendMessageCallback(ByVal state As Action, ByVal payload As Object)
     Private Sub SendMessage(ByVal state As Action, ByVal payload As Object)
         'will need to use Invoke if this method is called from a thread other than the GUI thread!

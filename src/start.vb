@@ -67,6 +67,11 @@ Partial Public Class start
     Dim Led_tmp(7) As Byte
     Dim dev_name As String = String.Empty
 
+    Dim IO_INDEX As Boolean
+    Dim SelectIndex As Integer
+    Dim all_path As String
+    Dim filename As String
+
     Public Sub New()
         InitializeComponent()
     End Sub
