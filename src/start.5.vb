@@ -198,6 +198,18 @@ Partial Public Class start
         VFD_com_open.Enabled = True
     End Sub
 
+    ''' <summary>
+    ''' The LM930 (index 1) has no settings, user character or firmware pages; the MB-4003 has all five.
+    ''' </summary>
+    Private Sub ComboBox_VFDDevice_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_VFDDevice.SelectedIndexChanged
+        info_ctl.TabPages.Clear()
+        If ComboBox_VFDDevice.SelectedIndex = 1 Then
+            info_ctl.TabPages.AddRange(New TabPage() {msgpage, sendpage})
+        Else
+            info_ctl.TabPages.AddRange(New TabPage() {cmdpage, msgpage, definepage, sendpage, isppage})
+        End If
+    End Sub
+
     Private Sub MSR_Rate_Set_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VFD_Rate_Set.SelectedIndexChanged
         ' Also reread from the box when the port opens.
         MSR_baud = Convert.ToInt32(VFD_Rate_Set.SelectedItem.ToString)

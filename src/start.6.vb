@@ -878,4 +878,51 @@ Partial Public Class start
         Return 0
     End Function
 
+    ''' <summary>
+    ''' Writes the firmware in file_route to the display: ISP mode, erase, then 64-byte blocks that the
+    ''' display acknowledges with their checksum, the low byte of their sum; a reset at the end.
+    ''' </summary>
+    Private Sub up_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles up_btn.Click
+        Dim firmware() As Byte = IO.File.ReadAllBytes(file_route.Text)
+        Dim offset, count, i As Integer
+        Dim checksum As Byte
+        up_btn.Enabled = False
+        percent_bar.Value = 0
+        ' A display that answered load_btn's ID query takes the newer ISP entry command.
+        If String.IsNullOrEmpty(dev_name) Then
+            isp_cmd()
+        Else
+            new_isp_cmd()
+        End If
+        Delay(500)
+        search_cmd()
+        Scan_Cmd()
+        If Erase_cmd() = 0 Then
+            MessageBox.Show("Erase Fail")
+            up_btn.Enabled = True
+            Return
+        End If
+        For offset = 0 To firmware.Length - 1 Step 64
+            count = Math.Min(64, firmware.Length - offset)
+            checksum = 0
+            For i = offset To offset + count - 1
+                checksum = CByte((CInt(checksum) + firmware(i)) And &HFF)
+            Next
+            com_VFD.Write(firmware, offset, count)
+            If check_ack(checksum) = 0 Then
+                MessageBox.Show("Update Fail")
+                up_btn.Enabled = True
+                Return
+            End If
+            percent_bar.Value = (offset + count) * 100 \ firmware.Length
+        Next
+        Reset_Cmd()
+        MessageBox.Show("Update Finish")
+        up_btn.Enabled = True
+    End Sub
+
+    Private Sub ButtonMSRclear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMSRclear.Click
+        MSRTestBlock.Text = String.Empty
+    End Sub
+
 End Class

@@ -1,0 +1,10 @@
+#!/bin/sh
+# Builds everything (program, stand-ins, tests) into bin/ and runs the tests under Mono and Xvfb.
+set -e
+cd "$(dirname "$0")"
+dotnet build tests/NorvaVio.Tests.vbproj -nologo -v q
+stubs/native/build.sh bin
+stubs/serial/vports.sh
+runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
+cd bin
+xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" NorvaVio.Tests.dll -noshadow

@@ -1,0 +1,77 @@
+Imports System.IO
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the main form as the program does, in a fresh working folder, and answers the dialogs it
+''' opens: message boxes are recorded and closed, other dialogs go to OnDialog.
+''' </summary>
+Module Ui
+    Public ReadOnly Messages As New List(Of String)
+    Public OnDialog As Func(Of Form, Boolean)
+    Private WithEvents Watcher As New Timer With {.Interval = 20}
+
+    Function Open(Optional ByVal profile As String = Nothing) As NorvaVio.start
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "norvavio-" & Guid.NewGuid().ToString("N"))
+        Dim program As String = AppDomain.CurrentDomain.BaseDirectory
+        Directory.CreateDirectory(folder)
+        For Each model As String In Directory.GetDirectories(Path.Combine(program, "XML File"))
+            Dim target As String = Path.Combine(folder, "XML File", Path.GetFileName(model))
+            Directory.CreateDirectory(target)
+            File.Copy(Path.Combine(model, "Initial.xml"), Path.Combine(target, "Initial.xml"))
+        Next
+        File.Copy(Path.Combine(program, "Version.ini"), Path.Combine(folder, "Version.ini"))
+        If profile IsNot Nothing Then File.Copy(Path.Combine(folder, "XML File", profile, "Initial.xml"), Path.Combine(folder, "Initial.xml"))
+        Environment.CurrentDirectory = folder
+        Messages.Clear()
+        OnDialog = Nothing
+        Watcher.Start()
+        Dim form As New NorvaVio.start()
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
+        Return DirectCast(parent.Controls.Find(name, True)(0), T)
+    End Function
+
+    ''' <summary>Brings the control's tab pages to the front, as a user does, and clicks it.</summary>
+    Sub Click(ByVal form As Form, ByVal name As String)
+        Dim button = Find(Of Button)(form, name)
+        Show(button)
+        button.PerformClick()
+    End Sub
+
+    Sub Show(ByVal control As Control)
+        Dim page = control.Parent
+        While page IsNot Nothing
+            If TypeOf page Is TabPage Then DirectCast(page.Parent, TabControl).SelectedTab = DirectCast(page, TabPage)
+            page = page.Parent
+        End While
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Pumps the form's messages until the condition holds or 10 seconds pass.</summary>
+    Function WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 10) As Boolean
+        Dim deadline As Date = Date.Now.AddSeconds(seconds)
+        While Not condition()
+            If Date.Now > deadline Then Return False
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+        Return True
+    End Function
+
+    Private Sub Watcher_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Watcher.Tick
+        For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If dialog.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)))
+                dialog.Close()
+            ElseIf Not TypeOf dialog Is NorvaVio.start AndAlso OnDialog IsNot Nothing AndAlso dialog.Visible Then
+                If OnDialog(dialog) Then OnDialog = Nothing
+            End If
+        Next
+    End Sub
+End Module
