@@ -13,6 +13,12 @@ Module Ui
     Private WithEvents Watcher As New Timer With {.Interval = 20}
 
     Function Open(Optional ByVal profile As String = Nothing) As NorvaVio.start
+        Prepare(profile)
+        Return Start()
+    End Function
+
+    ''' <summary>Makes a working folder as the program ships it, with the model's profile as Initial.xml.</summary>
+    Sub Prepare(Optional ByVal profile As String = Nothing)
         Dim folder As String = Path.Combine(Path.GetTempPath(), "norvavio-" & Guid.NewGuid().ToString("N"))
         Dim program As String = AppDomain.CurrentDomain.BaseDirectory
         Directory.CreateDirectory(folder)
@@ -24,6 +30,9 @@ Module Ui
         File.Copy(Path.Combine(program, "Version.ini"), Path.Combine(folder, "Version.ini"))
         If profile IsNot Nothing Then File.Copy(Path.Combine(folder, "XML File", profile, "Initial.xml"), Path.Combine(folder, "Initial.xml"))
         Environment.CurrentDirectory = folder
+    End Sub
+
+    Function Start() As NorvaVio.start
         Messages.Clear()
         OnDialog = Nothing
         Watcher.Start()
@@ -33,8 +42,18 @@ Module Ui
         Return form
     End Function
 
+    ''' <summary>The form's control of that name, also while it stands on a removed tab.</summary>
     Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
-        Return DirectCast(parent.Controls.Find(name, True)(0), T)
+        Dim field = parent.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
+        Return DirectCast(field.GetValue(parent), T)
+    End Function
+
+    Function Text(ByVal parent As Control, ByVal name As String) As String
+        Return Find(Of Control)(parent, name).Text
+    End Function
+
+    Function Tabs(ByVal form As Form) As String()
+        Return Find(Of TabControl)(form, "Page").TabPages.Cast(Of TabPage)().Select(Function(page) page.Name).ToArray()
     End Function
 
     ''' <summary>Brings the control's tab pages to the front, as a user does, and clicks it.</summary>
