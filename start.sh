@@ -10,7 +10,8 @@ if [ ! -f bin/NorvaVio.exe ] || [ ! -f bin/VfdStandIn.exe ]; then
 fi
 stubs/serial/vports.sh
 cd bin
+# The preloaded library lets Mono's SerialPort open the virtual ports (see stubs/serial/ptymodem.c).
 if [ -n "$DISPLAY" ]; then
-    exec mono NorvaVio.exe
+    exec env LD_PRELOAD="$PWD/libptymodem.so" mono NorvaVio.exe
 fi
-exec xvfb-run -a -s "-screen 0 1280x1024x24" mono NorvaVio.exe
+exec xvfb-run -a -s "-screen 0 1280x1024x24" env LD_PRELOAD="$PWD/libptymodem.so" mono NorvaVio.exe

@@ -7,4 +7,4 @@ stubs/native/build.sh bin
 stubs/serial/vports.sh
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 cd bin
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" NorvaVio.Tests.dll -noshadow
+xvfb-run -a -s "-screen 0 1280x1024x24" env LD_PRELOAD="$PWD/libptymodem.so" mono "$runner" NorvaVio.Tests.dll -noshadow

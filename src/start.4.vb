@@ -789,13 +789,14 @@ Partial Public Class start
 
         For t = 0 To 99
             ' Clearing the buffer after a match keeps the same byte from acknowledging a second
-            ' check. At most 100 polls are made, each one Delay(1) apart.
+            ' check. At most 100 polls are made, each one Delay(10) apart: one timer tick on
+            ' Windows, and 10 ms where the tick count moves every millisecond, as under Mono.
             If checksum = VFD_buffer Then
                 VFD_buffer = &H0
                 Return (1)
             End If
 
-            Delay(1)
+            Delay(10)
         Next
         Return (0)
 

@@ -434,7 +434,7 @@ Partial Public Class start
         hex = hex.Replace(" ", "")
 
         ' Length is half the digit count; i is always even, so i / 2 is an exact index.
-        Dim bytes((CType(hex.Length, Double) / 2) + 1 - 1) As Byte
+        Dim bytes((CType(hex.Length, Double) / 2) - 1) As Byte
         Dim i As Integer = 0
         ' An odd number of digits throws at the last pair, because Substring(i, 2) runs past the
         ' end. "1C1A" gives two bytes, &H1C and &H1A.

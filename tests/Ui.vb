@@ -72,6 +72,19 @@ Module Ui
         Application.DoEvents()
     End Sub
 
+    ''' <summary>A dialog handler that answers a file dialog with the path given, after a second's look.</summary>
+    Function ChooseFile(ByVal path As String) As Func(Of Form, Boolean)
+        Return Function(dialog)
+                   Threading.Thread.Sleep(1000)
+                   Dim controls = dialog.Controls.Cast(Of Control)().ToList()
+                   Dim label = controls.First(Function(c) c.Text = "File name:")
+                   Dim box = controls.Where(Function(c) c.GetType() Is GetType(ComboBox)).OrderBy(Function(c) Math.Abs(c.Top - label.Top)).First()
+                   box.Text = path
+                   DirectCast(controls.First(Function(c) TypeOf c Is Button AndAlso (c.Text = "Save" OrElse c.Text = "Open")), Button).PerformClick()
+                   Return True
+               End Function
+    End Function
+
     ''' <summary>Pumps the form's messages until the condition holds or 10 seconds pass.</summary>
     Function WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 10) As Boolean
         Dim deadline As Date = Date.Now.AddSeconds(seconds)

@@ -24,6 +24,8 @@ Module VfdStandIn
         Dim firmwarePath As String = If(args.Length > 4, args(4), "vfd-firmware.bin")
         Dim port As New SerialPort(args(0), 9600)
         port.Open()
+        port.DiscardInBuffer()
+        Console.WriteLine("VFD stand-in " & args(1) & " on " & args(0))
         Dim pending As New List(Of Byte)
         Dim firmware As New List(Of Byte)
         Dim stage As Integer = 0 ' 0: commands, 1: ISP mode before the erase, 2: firmware blocks

@@ -9,3 +9,4 @@ for pair in watchdog:WatchDog digital:Digital gpio:GPIO cashdrawer:CashDrawer \
             "hwmonitor:Hardware Monitor" battery:SBS_Battery multilangxml:multilangXML; do
     gcc -shared -fPIC -O2 -Wall -o "$out/lib${pair#*:}.so" "${pair%%:*}.c"
 done
+gcc -shared -fPIC -O2 -Wall -o "$out/libptymodem.so" ../serial/ptymodem.c -ldl
