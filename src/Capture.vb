@@ -22,9 +22,14 @@ Public Class Capture
             Dim view As Fid.Fiv = captureResult.Data.Views(0)
             Dim image As Bitmap = _sender.CreateBitmap(view.RawImage, view.Width, view.Height)
             Me.Invoke(New MethodInvoker(Sub() pbFingerprint.Image = image))
+            NextCapture()
         Catch ex As Exception
             Me.Invoke(New MethodInvoker(Sub() MessageBox.Show("Error:  " & ex.Message)))
         End Try
+    End Sub
+
+    ''' <summary>One image is all that Capture takes; Stream asks the reader for the next one here.</summary>
+    Protected Overridable Sub NextCapture()
     End Sub
 
     Private Sub Capture_FormClosed(ByVal sender As System.Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed

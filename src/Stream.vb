@@ -1,34 +1,14 @@
-Imports DPUruNet
-
 ''' <summary>
-''' Opens the current reader and shows one captured image after another until it is closed.
+''' The capture dialog over and over: each image is shown as it comes, until the dialog is closed.
 ''' </summary>
 Public Class Stream
+    Inherits Capture
 
-    Public _sender As start
-
-    Private Sub Stream_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If Not _sender.OpenReader() OrElse Not _sender.StartCaptureAsync(AddressOf OnCaptured) Then
-            Me.Close()
-        End If
+    Public Sub New()
+        Me.Text = "Streaming"
     End Sub
 
-    ''' <summary>
-    ''' Runs on the reader's thread: shows the image, then asks the reader for the next one.
-    ''' </summary>
-    Private Sub OnCaptured(ByVal captureResult As CaptureResult)
-        Try
-            If Not _sender.CheckCaptureResult(captureResult) Then Return
-            Dim view As Fid.Fiv = captureResult.Data.Views(0)
-            Dim image As Bitmap = _sender.CreateBitmap(view.RawImage, view.Width, view.Height)
-            Me.Invoke(New MethodInvoker(Sub() pbFingerprint.Image = image))
-            _sender.CaptureFingerAsync()
-        Catch ex As Exception
-            Me.Invoke(New MethodInvoker(Sub() MessageBox.Show("Error:  " & ex.Message)))
-        End Try
-    End Sub
-
-    Private Sub Stream_FormClosed(ByVal sender As System.Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
-        _sender.CancelCaptureAndCloseReader(AddressOf OnCaptured)
+    Protected Overrides Sub NextCapture()
+        _sender.CaptureFingerAsync()
     End Sub
 End Class
