@@ -915,6 +915,7 @@ Partial Public Class start
                 Return
             End If
             percent_bar.Value = (offset + count) * 100 \ firmware.Length
+            percent_bar.Refresh()
         Next
         Reset_Cmd()
         MessageBox.Show("Update Finish")
