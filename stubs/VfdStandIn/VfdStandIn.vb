@@ -33,7 +33,7 @@ Module VfdStandIn
             Dim burst As Byte() = ReadBurst(port)
             File.AppendAllText(logPath, BitConverter.ToString(burst).Replace("-", " ") & Environment.NewLine)
             If stage = 2 Then
-                If IndexOf(New List(Of Byte)(burst), ResetCommand) = 0 AndAlso burst.Length = ResetCommand.Length Then
+                If burst.SequenceEqual(ResetCommand) Then
                     File.WriteAllBytes(firmwarePath, firmware.ToArray())
                     stage = 0
                 Else
@@ -48,8 +48,7 @@ Module VfdStandIn
             End If
             pending.AddRange(burst)
             If stage = 1 Then
-                Dim at As Integer = IndexOf(pending, EraseCommand)
-                If at >= 0 Then
+                If IndexOf(pending, EraseCommand) >= 0 Then
                     port.Write(New Byte() {&HAA}, 0, 1)
                     firmware.Clear()
                     pending.Clear()
