@@ -860,6 +860,13 @@ Partial Public Class start
         '
         'GroupBox7
         '
+        Me.GroupBox7.Controls.Add(Me.Label42)
+        Me.GroupBox7.Controls.Add(Me.ValText)
+        Me.GroupBox7.Controls.Add(Me.IO_Mean)
+        Me.GroupBox7.Controls.Add(Me.Label44)
+        Me.GroupBox7.Controls.Add(Me.IO_Result)
+        Me.GroupBox7.Controls.Add(Me.IORead)
+        Me.GroupBox7.Controls.Add(Me.IOWrite)
         Me.GroupBox7.Location = New System.Drawing.Point(128, 134)
         Me.GroupBox7.Name = "GroupBox7"
         Me.GroupBox7.Size = New System.Drawing.Size(329, 205)
@@ -868,6 +875,10 @@ Partial Public Class start
         '
         'GroupBox6
         '
+        Me.GroupBox6.Controls.Add(Me.Label6)
+        Me.GroupBox6.Controls.Add(Me.Label14)
+        Me.GroupBox6.Controls.Add(Me.Dinput)
+        Me.GroupBox6.Controls.Add(Me.Doutput)
         Me.GroupBox6.Location = New System.Drawing.Point(128, 28)
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(329, 97)
@@ -908,6 +919,12 @@ Partial Public Class start
         '
         'GroupBox8
         '
+        Me.GroupBox8.Controls.Add(Me.Label46)
+        Me.GroupBox8.Controls.Add(Me.GPort)
+        Me.GroupBox8.Controls.Add(Me.Set_GPDirect)
+        Me.GroupBox8.Controls.Add(Me.Label49)
+        Me.GroupBox8.Controls.Add(Me.PGP_Result)
+        Me.GroupBox8.Controls.Add(Me.Label52)
         Me.GroupBox8.Location = New System.Drawing.Point(136, 22)
         Me.GroupBox8.Name = "GroupBox8"
         Me.GroupBox8.Size = New System.Drawing.Size(355, 196)

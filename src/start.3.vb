@@ -8,6 +8,11 @@ Partial Public Class start
     Inherits System.Windows.Forms.Form
 
     Private Sub start_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono a label without text has no window shown and keeps its place below the row
+        ' pictures; each is brought in front once it shows text, where it stands on Windows.
+        For Each field As Label In Monitor_Page.Controls.OfType(Of Label)().Concat(TabPage1.Controls.OfType(Of Label)())
+            AddHandler field.SizeChanged, Sub() field.BringToFront()
+        Next
         Dim mystring As String
         mystring = System.IO.Path.Combine(System.Environment.CurrentDirectory(), "XML File")
         Dim file As String

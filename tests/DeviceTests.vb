@@ -7,7 +7,7 @@ Public Class DeviceTests
         Dim form = Ui.Open("PX-D100")
         Ui.Click(form, "IO_Initial")
         Assert.Equal("Initial OK!", Ui.Text(form, "IO_Initial"))
-        Ui.Find(Of TextBox)(form, "ValText").Text = "1f"
+        Ui.Reach(Of TextBox)(form, "ValText").Text = "1f"
         Ui.Click(form, "IOWrite")
         Assert.Contains("output=0x001F", File.ReadAllText("digital.txt"))
         File.AppendAllText("digital.txt", "input=0x12345" & vbLf)
@@ -23,11 +23,11 @@ Public Class DeviceTests
         Assert.Equal("Initial OK!", Ui.Text(form, "IO_Initial1"))
         Ui.Click(form, "Set_GPDirect")
         Assert.DoesNotContain("direction", File.ReadAllText("gpio.txt"))
-        Ui.Find(Of TextBox)(form, "GPort").Text = "f0"
+        Ui.Reach(Of TextBox)(form, "GPort").Text = "f0"
         Ui.Click(form, "Set_GPDirect")
         Assert.Equal("True", Ui.Text(form, "PGP_Result"))
         Assert.Contains("direction=0xF0", File.ReadAllText("gpio.txt"))
-        Ui.Find(Of TextBox)(form, "ValText").Text = "a5"
+        Ui.Reach(Of TextBox)(form, "ValText").Text = "a5"
         Ui.Click(form, "IOWrite")
         Assert.Contains("output=0xA5", File.ReadAllText("gpio.txt"))
         Assert.False(File.Exists("digital.txt"))
@@ -54,13 +54,13 @@ Public Class DeviceTests
     <Fact>
     Public Sub WatchdogStartsRefreshesAndStops()
         Dim form = Ui.Open("PX-D100")
-        Dim timeout = Ui.Find(Of TextBox)(form, "SetTimeout")
+        Dim timeout = Ui.Reach(Of TextBox)(form, "SetTimeout")
         Ui.Click(form, "watchdog_start")
         Assert.Equal({"Please type in number."}, Ui.Messages)
         timeout.Text = "256"
         Ui.Click(form, "watchdog_start")
         Assert.False(File.Exists("watchdog.txt"))
-        Ui.Find(Of RadioButton)(form, "WDT_MIN").Checked = True
+        Ui.Reach(Of RadioButton)(form, "WDT_MIN").Checked = True
         timeout.Text = "30"
         Ui.Click(form, "watchdog_start")
         Assert.Contains("unit=min", File.ReadAllText("watchdog.txt"))

@@ -5,7 +5,7 @@ Public Class FingerprintTests
     Private Function SelectReader() As NorvaVio.start
         Dim form = Ui.Open("PX-D100")
         Ui.OnDialog = Function(dialog)
-                          Ui.Find(Of Button)(dialog, "btnSelect").PerformClick()
+                          Ui.Reach(Of Button)(dialog, "btnSelect").PerformClick()
                           Return True
                       End Function
         Ui.Click(form, "btnReaderSelect")

@@ -43,16 +43,16 @@ Public Class SerialTests
             program.DiscardInBuffer()
         End Using
         StartVfd(model, "FWV-4003-A01-21-202008")
-        Ui.Find(Of ComboBox)(form, "ComboBox_VFDDevice").SelectedIndex = device
-        Ui.Find(Of ComboBox)(form, "VFD_com_list").SelectedItem = "/dev/ttyUSB72"
+        Ui.Reach(Of ComboBox)(form, "ComboBox_VFDDevice").SelectedIndex = device
+        Ui.Reach(Of ComboBox)(form, "VFD_com_list").SelectedItem = "/dev/ttyUSB72"
         Ui.Click(form, "VFD_com_open")
         _form = form
         Return form
     End Function
 
-    ''' <summary>Closes the VFD port as a user does, so no receive thread outlives its test.</summary>
+    ''' <summary>Closes the VFD port that a test left open, so no receive thread outlives its test.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        If _form IsNot Nothing AndAlso Ui.Find(Of Button)(_form, "VFD_com_close").Enabled Then Ui.Click(_form, "VFD_com_close")
+        If _form IsNot Nothing AndAlso Ui.Find(Of Button)(_form, "VFD_com_close").Enabled Then Ui.Find(Of Button)(_form, "VFD_com_close").PerformClick()
         If _peer IsNot Nothing Then _peer.Close()
         If _vfd IsNot Nothing Then
             _vfd.Kill()
@@ -63,7 +63,7 @@ Public Class SerialTests
     <Fact>
     Public Sub IButtonShowsTheKeyData()
         Dim form = Ui.Open("PX-D100")
-        Ui.Find(Of ComboBox)(form, "CBBox_IBT_comlist").SelectedItem = "/dev/ttyUSB70"
+        Ui.Reach(Of ComboBox)(form, "CBBox_IBT_comlist").SelectedItem = "/dev/ttyUSB70"
         Ui.Click(form, "IBT_com_open")
         Peer(70).Write("01A2B3C4D5E6F708")
         Assert.True(Ui.WaitFor(Function() Ui.Text(form, "IBT_data") = "01A2B3C4D5E6F708"))
@@ -76,7 +76,7 @@ Public Class SerialTests
     Public Sub RfidListsCardNumbers()
         Dim form = Ui.Open("PX-D100")
         Dim box = Ui.Find(Of TextBox)(form, "TextBox_RFID")
-        Ui.Find(Of ComboBox)(form, "listBox_com").SelectedItem = "/dev/ttyUSB71"
+        Ui.Reach(Of ComboBox)(form, "listBox_com").SelectedItem = "/dev/ttyUSB71"
         Ui.Click(form, "Button_rfid_com_open")
         Assert.Equal("/dev/ttyUSB71 opened" & Environment.NewLine, box.Text)
         Ui.Click(form, "Button_clear_RFIDMsg")
@@ -117,7 +117,7 @@ Public Class SerialTests
         Assert.Equal("Open Success", Ui.Text(form, "now_lab"))
         Assert.StartsWith("1F", VfdLog())
         Ui.Click(form, "VFD_com_close")
-        Ui.Find(Of ComboBox)(form, "ComboBox_VFDDevice").SelectedIndex = 0
+        Ui.Reach(Of ComboBox)(form, "ComboBox_VFDDevice").SelectedIndex = 0
         Assert.Equal({"cmdpage", "msgpage", "definepage", "sendpage", "isppage"}, pages.TabPages.Cast(Of TabPage)().Select(Function(p) p.Name).ToArray())
         form.Close()
     End Sub
@@ -125,9 +125,9 @@ Public Class SerialTests
     <Fact>
     Public Sub VfdSettingsAreSentSavedAndLoaded()
         Dim form = OpenVfd("P4000 MB-4003")
-        Dim international = Ui.Find(Of ComboBox)(form, "international_box")
-        Dim command = Ui.Find(Of ComboBox)(form, "cmdbox")
-        Dim baud = Ui.Find(Of ComboBox)(form, "baudrate_box")
+        Dim international = Ui.Reach(Of ComboBox)(form, "international_box")
+        Dim command = Ui.Reach(Of ComboBox)(form, "cmdbox")
+        Dim baud = Ui.Reach(Of ComboBox)(form, "baudrate_box")
         international.SelectedIndex = 2
         command.SelectedIndex = 1
         baud.SelectedIndex = 1
@@ -149,20 +149,20 @@ Public Class SerialTests
     <Fact>
     Public Sub VfdMessageLinesAreSentAndConverted()
         Dim form = OpenVfd("P4000 MB-4003")
-        Dim upper = Ui.Find(Of TextBox)(form, "upper_msg")
+        Dim upper = Ui.Reach(Of TextBox)(form, "upper_msg")
         upper.Text = "HELLO"
-        Ui.Find(Of TextBox)(form, "lower_msg").Text = "WORLD"
-        Ui.Find(Of CheckBox)(form, "show_chk").Checked = True
-        Ui.Find(Of CheckBox)(form, "scroll_chk").Checked = True
+        Ui.Reach(Of TextBox)(form, "lower_msg").Text = "WORLD"
+        Ui.Reach(Of CheckBox)(form, "show_chk").Checked = True
+        Ui.Reach(Of CheckBox)(form, "scroll_chk").Checked = True
         Ui.Click(form, "msg_send")
         Dim zeros = String.Concat(Enumerable.Repeat(" 00", 15))
         Assert.EndsWith("1C 1D 01 01 1C 1A 48 45 4C 4C 4F" & zeros & " 57 4F 52 4C 44" & zeros & " 1C 2C 0C ", VfdLog())
-        Ui.Find(Of RadioButton)(form, "HEX_Chk").Checked = True
+        Ui.Reach(Of RadioButton)(form, "HEX_Chk").Checked = True
         Assert.Equal("48", Ui.Text(form, "w_text_H1"))
         Assert.Equal("20", Ui.Text(form, "w_text_H6"))
         Assert.Equal("57", Ui.Text(form, "w_text_H21"))
-        Ui.Find(Of TextBox)(form, "w_text_H1").Text = "4A"
-        Ui.Find(Of RadioButton)(form, "ASCII_Chk").Checked = True
+        Ui.Reach(Of TextBox)(form, "w_text_H1").Text = "4A"
+        Ui.Reach(Of RadioButton)(form, "ASCII_Chk").Checked = True
         Assert.Equal("JELLO", upper.Text.Trim())
         upper.Text = New String("x"c, 21)
         Ui.Click(form, "msg_send")
@@ -175,10 +175,10 @@ Public Class SerialTests
     <Fact>
     Public Sub VfdUserCharacterIsDefinedAndSwitched()
         Dim form = OpenVfd("P4000 MB-4003")
-        Ui.Find(Of CheckBox)(form, "Line1_1").Checked = True
-        Ui.Find(Of CheckBox)(form, "Line1_5").Checked = True
-        Ui.Find(Of CheckBox)(form, "Line7_3").Checked = True
-        Ui.Find(Of TextBox)(form, "charid").Text = "41"
+        Ui.Reach(Of CheckBox)(form, "Line1_1").Checked = True
+        Ui.Reach(Of CheckBox)(form, "Line1_5").Checked = True
+        Ui.Reach(Of CheckBox)(form, "Line7_3").Checked = True
+        Ui.Reach(Of TextBox)(form, "charid").Text = "41"
         Ui.Click(form, "char_send")
         Ui.Click(form, "Char_Set")
         Ui.Click(form, "Char_cancel")
@@ -191,15 +191,15 @@ Public Class SerialTests
     <Fact>
     Public Sub VfdCommandsAreSentInHexOrAscii()
         Dim form = OpenVfd("P4000 MB-4003", 1)
-        Ui.Find(Of RadioButton)(form, "M_Hex").Checked = True
-        Dim hex = Ui.Find(Of TextBox)(form, "CMD_EDIT")
+        Ui.Reach(Of RadioButton)(form, "M_Hex").Checked = True
+        Dim hex = Ui.Reach(Of TextBox)(form, "CMD_EDIT")
         hex.Text = "1B4"
         Ui.Click(form, "CMD_Send")
         Assert.Equal({"Please input even the integer"}, Ui.Messages)
         hex.Text = "1B40"
         Ui.Click(form, "CMD_Send")
-        Ui.Find(Of RadioButton)(form, "M_Ascii").Checked = True
-        Ui.Find(Of TextBox)(form, "ascii_edit").Text = "AB"
+        Ui.Reach(Of RadioButton)(form, "M_Ascii").Checked = True
+        Ui.Reach(Of TextBox)(form, "ascii_edit").Text = "AB"
         Ui.Click(form, "CMD_Send")
         Ui.Click(form, "CMD_Clear")
         Assert.EndsWith("1F 1B 40 41 42 0C ", VfdLog())
@@ -246,8 +246,7 @@ Public Class SerialTests
     <Fact>
     Public Sub MsrClearEmptiesTheSwipeBox()
         Dim form = Ui.Open("PX-D100")
-        Dim block = Ui.Find(Of TextBox)(form, "MSRTestBlock")
-        Ui.Show(block)
+        Dim block = Ui.Reach(Of TextBox)(form, "MSRTestBlock")
         block.Text = "%B4111111111111111^CARD/TEST^2912101?" & vbCrLf
         Ui.Click(form, "ButtonMSRclear")
         Assert.Equal("", block.Text)

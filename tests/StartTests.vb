@@ -43,7 +43,7 @@ Public Class StartTests
     <Fact>
     Public Sub LoadingAModelRebuildsTheTabs()
         Dim form = Ui.Open("PX-G200")
-        Dim models = Ui.Find(Of ListBox)(form, "XmlView")
+        Dim models = Ui.Reach(Of ListBox)(form, "XmlView")
         models.SelectedItem = "PX-D100"
         Ui.Click(form, "BtnXML")
         Assert.Equal(File.ReadAllText(Path.Combine("XML File", "PX-D100", "Initial.xml")), File.ReadAllText("Initial.xml"))
@@ -58,6 +58,7 @@ Public Class StartTests
         Assert.Equal("PX-G200", Ui.Text(form, "IOName"))
         Assert.Equal({"TabPage1", "ibutton", "FingerPrint", "RFID", "VFD", "MSR", "ProgramGPIO", "Digital", "Cash_Page", "Monitor_Page", "SBSBattery", "About"}, Ui.Tabs(form))
         Assert.Equal("CPU FAN", Ui.Text(form, "FAN1"))
+        Assert.Equal({"+3.3V", "+5V", ""}, {Ui.Text(form, "Vlab2"), Ui.Text(form, "Vlab3"), Ui.Text(form, "Vlab8")})
         Assert.False(Ui.Find(Of GroupBox)(form, "WDT_MSGroup").Enabled)
         form.Close()
     End Sub

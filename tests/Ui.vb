@@ -58,10 +58,16 @@ Module Ui
 
     ''' <summary>Brings the control's tab pages to the front, as a user does, and clicks it.</summary>
     Sub Click(ByVal form As Form, ByVal name As String)
-        Dim button = Find(Of Button)(form, name)
-        Show(button)
-        button.PerformClick()
+        Reach(Of Button)(form, name).PerformClick()
     End Sub
+
+    ''' <summary>The control of that name as a user reaches it: standing on the form, its tab pages in front.</summary>
+    Function Reach(Of T As Control)(ByVal form As Form, ByVal name As String) As T
+        Dim control = Find(Of T)(form, name)
+        Assert.Same(form, control.FindForm())
+        Show(control)
+        Return control
+    End Function
 
     Sub Show(ByVal control As Control)
         Dim page = control.Parent

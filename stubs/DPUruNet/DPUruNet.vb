@@ -1,7 +1,7 @@
 ' Stand-in for the fingerprint SDK's .NET assembly DPUruNet, which drives a USB reader that is not
 ' here. It offers one reader that "captures" the grayscale image file named by the environment
-' variable DPURUNET_IMAGE (any format System.Drawing reads); with no such file a capture ends in
-' DP_FAILURE. Only the members that NorvaVio calls are here.
+' variable DPURUNET_IMAGE (any format System.Drawing reads); with no such file, or one that is no
+' image, a capture ends in DP_FAILURE. Only the members that NorvaVio calls are here.
 Imports System.Collections.Generic
 Imports System.Drawing
 Imports System.Threading
@@ -127,20 +127,26 @@ Namespace DPUruNet
                 result.ResultCode = Constants.ResultCode.DP_FAILURE
                 result.Quality = Constants.CaptureQuality.DP_QUALITY_NO_FINGER
             Else
-                Dim view As New Fid.Fiv
-                Using bmp As New Bitmap(path)
-                    view.Width = bmp.Width
-                    view.Height = bmp.Height
-                    view.RawImage = New Byte(bmp.Width * bmp.Height - 1) {}
-                    For y As Integer = 0 To bmp.Height - 1
-                        For x As Integer = 0 To bmp.Width - 1
-                            Dim c As Color = bmp.GetPixel(x, y)
-                            view.RawImage(y * bmp.Width + x) = CByte((CInt(c.R) + c.G + c.B) \ 3)
+                Try
+                    Dim view As New Fid.Fiv
+                    Using bmp As New Bitmap(path)
+                        view.Width = bmp.Width
+                        view.Height = bmp.Height
+                        view.RawImage = New Byte(bmp.Width * bmp.Height - 1) {}
+                        For y As Integer = 0 To bmp.Height - 1
+                            For x As Integer = 0 To bmp.Width - 1
+                                Dim c As Color = bmp.GetPixel(x, y)
+                                view.RawImage(y * bmp.Width + x) = CByte((CInt(c.R) + c.G + c.B) \ 3)
+                            Next
                         Next
-                    Next
-                End Using
-                result.Data = New Fid
-                result.Data.Views.Add(view)
+                    End Using
+                    result.Data = New Fid
+                    result.Data.Views.Add(view)
+                Catch ex As Exception
+                    ' No image, or one being overwritten: the capture fails as with no file.
+                    result.ResultCode = Constants.ResultCode.DP_FAILURE
+                    result.Quality = Constants.CaptureQuality.DP_QUALITY_NO_FINGER
+                End Try
             End If
             Status.Status = Constants.ReaderStatuses.DP_STATUS_READY
             RaiseEvent On_Captured(result)

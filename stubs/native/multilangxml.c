@@ -1,7 +1,8 @@
 /* Stand-in for multilangXML.dll: reads the field com_type of Initial.xml in the working folder,
  * <Field ID="com_type">text</Field>, into buffer, one byte a character; the monitor labels
- * (451-460, 470-472, 480-481) two bytes a character, low byte first. Returns 1 when the field is
- * there, else 0. The buffer is taken to hold 101 bytes, as the callers' buffers do. */
+ * (451-460, 470-472, 480-481) two bytes a character, low byte first; a zero character ends it
+ * where it is shorter than the buffer. Returns 1 when the field is there, else 0. The buffer is
+ * taken to hold 101 bytes, as the callers' buffers do. */
 #include <stdint.h>
 #include <stdio.h>
 #include <stdlib.h>
@@ -37,6 +38,8 @@ uint8_t Initial_XML(uint8_t *buffer, int32_t nID, int32_t com_type)
         } else
             buffer[i] = (uint8_t)start[i];
     }
+    if (length < limit) /* a zero character ends the field */
+        buffer[wide ? 2 * length : length] = buffer[wide ? 2 * length + 1 : length] = 0;
     free(xml);
     return 1;
 }
