@@ -42,7 +42,7 @@ Module extern_dll
     Declare Function fnPxGetCashDrawerStatus Lib "CashDrawer.dll" (ByVal num_drawer As Short) As Boolean
 
     Declare Function GetPhysLong Lib "WinIo.dll" (ByVal PhysAddr As Long, ByRef PhysVal As Long) As Boolean
-    Declare Function SetPhysLong Lib "WinIo.dll" (ByVal PhysAddr As Double, ByVal PhysVal As Double) As Boolean
+    Declare Function SetPhysLong Lib "WinIo.dll" (ByVal PhysAddr As IntPtr, ByVal PhysVal As Integer) As Boolean
     Declare Function GetPortVal Lib "WinIo.dll" (ByVal PortAddr As Integer, ByRef PortVal As Integer, ByVal bSize As Byte) As Boolean
     Declare Function SetPortVal Lib "WinIo.dll" (ByVal PortAddr As Integer, ByVal PortVal As Integer, ByVal bSize As Byte) As Boolean
     Declare Function InitializeWinIo Lib "WinIo.dll" () As Boolean ' call this everytime before you call the port operation

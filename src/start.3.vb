@@ -30,6 +30,7 @@ Partial Public Class start
             Do While Not Objsr.EndOfStream
                 versionInfo = versionInfo + Objsr.ReadLine() + vbNewLine
             Loop
+            Objsr.Close()
             VersionText.Text = versionInfo
         Catch ex As Exception
 
@@ -115,7 +116,7 @@ Partial Public Class start
         cmdbox.Items.Add("CD5220")
         cmdbox.Items.Add("EMAX") ' Add EMAX & LOGIC
         cmdbox.Items.Add("LOGIC")
-        VFD_com_list.SelectedIndex = 0
+        If VFD_com_list.Items.Count > 0 Then VFD_com_list.SelectedIndex = 0
         VFD_Rate_Set.SelectedIndex = 0
         baudrate_box.SelectedIndex = 0
         ASCII_Chk.Checked = True
@@ -348,7 +349,7 @@ Partial Public Class start
         Timeout = 0
         SEC_VALUE = 0
 
-        If SetTimeout.Text = "" Then
+        If Not Integer.TryParse(SetTimeout.Text, Nothing) Then
             MessageBox.Show("Please type in number.")
             Exit Sub
         End If
@@ -475,9 +476,9 @@ Partial Public Class start
 
     Private Sub ProgramGPIO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProgramGPIO.Click
         Dim IOResult As Boolean
-        IOResult = extern_dll.ProxDigital_Initial()
+        IOResult = extern_dll.ProxGPIO_Initial()
         If (IOResult = True) Then
-            IO_Initial.Text = "Initial OK!"
+            IO_Initial1.Text = "Initial OK!"
         End If
     End Sub
 
@@ -584,6 +585,10 @@ Partial Public Class start
         Dim dir_select = System.Environment.CurrentDirectory()
         'Copy file to current path
         Dim foi As New FileInfo(route)
+        If Not foi.Exists Then
+            MsgBox("Can't Find Initial.xml")
+            Exit Sub
+        End If
         ' Overwrite is on, so the selected model's Initial.xml replaces the one in the working
         ' folder. That copy is the file start_Load checks for on the next launch.
         foi.CopyTo(Path.Combine(dir_select, "Initial.xml"), True)

@@ -300,7 +300,9 @@ Partial Public Class start
                     ' was read. A pause of more than about one poll inside a key splits it into
                     ' two readings. The 300 ms sleep after showing it keeps the next reading from
                     ' following at once.
-                    IBT_data.Text = s
+                    ' BeginInvoke, as the close handler waits for this thread on the UI thread.
+                    Dim reading As String = s
+                    Me.BeginInvoke(New MethodInvoker(Sub() IBT_data.Text = reading))
                     s = String.Empty
                     IBT_read_flag = False
                     Thread.Sleep(300)
@@ -315,7 +317,10 @@ Partial Public Class start
     Private Sub iButtonStart_Click(sender As System.Object, e As System.EventArgs) Handles IBT_com_open.Click
         com_IBT = New SerialPort(IBT_name, 9600, Parity.None, 8, StopBits.One)
         com_IBT.ReadTimeout = 5000 'Set timeout value to 5 seconds.
-        com_IBT.Open()
+        Try
+            com_IBT.Open()
+        Catch ex As Exception
+        End Try
         If com_IBT.IsOpen Then
             CBBox_IBT_comlist.Enabled = False
             IBT_com_open.Enabled = False
@@ -673,7 +678,10 @@ Partial Public Class start
     Private Sub Button_rfid_com_Click(sender As System.Object, e As System.EventArgs) Handles Button_rfid_com_open.Click
         com_RFID = New SerialPort(RFID_name, 19200, Parity.None, 8, StopBits.One)
         com_RFID.ReadTimeout = 5000 'Set timeout value to 5 seconds.
-        com_RFID.Open()
+        Try
+            com_RFID.Open()
+        Catch ex As Exception
+        End Try
         If com_RFID.IsOpen Then
             TextBox_RFID.Text &= RFID_name & " opened" & Environment.NewLine
             TextBox_RFID.SelectionStart = TextBox_RFID.TextLength
@@ -740,10 +748,13 @@ Partial Public Class start
             Else
                 If RFID_read_flag = True Then
 
-                    TextBox_RFID.Text &= "Card number: "
-                    TextBox_RFID.Text &= s & Environment.NewLine
-                    TextBox_RFID.SelectionStart = TextBox_RFID.TextLength
-                    TextBox_RFID.ScrollToCaret()
+                    Dim card As String = s
+                    Me.BeginInvoke(New MethodInvoker(Sub()
+                                                         TextBox_RFID.Text &= "Card number: "
+                                                         TextBox_RFID.Text &= card & Environment.NewLine
+                                                         TextBox_RFID.SelectionStart = TextBox_RFID.TextLength
+                                                         TextBox_RFID.ScrollToCaret()
+                                                     End Sub))
                     s = String.Empty
                     RFID_read_flag = False
                     Thread.Sleep(300)

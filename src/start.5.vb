@@ -25,18 +25,18 @@ Partial Public Class start
         Dim temp_str As String
         MSR_baud = Convert.ToInt32(VFD_Rate_Set.SelectedItem.ToString)
         com_VFD = New SerialPort(com_VFD_name, MSR_baud, Parity.None, 8, StopBits.One)
-        com_VFD.Open()
-        If chk_rts.Checked = True Then
-            com_VFD.Handshake = Handshake.RequestToSend
-        Else
-            com_VFD.Handshake = Handshake.None
-        End If
-        ' Reads time out after 200 ms and writes after 5000 ms.
-        com_VFD.ReadTimeout = 200
-        com_VFD.WriteTimeout = 5000
-        Delay(100)
-
         Try
+            com_VFD.Open()
+            If chk_rts.Checked = True Then
+                com_VFD.Handshake = Handshake.RequestToSend
+            Else
+                com_VFD.Handshake = Handshake.None
+            End If
+            ' Reads time out after 200 ms and writes after 5000 ms.
+            com_VFD.ReadTimeout = 200
+            com_VFD.WriteTimeout = 5000
+            Delay(100)
+
             If com_VFD.IsOpen = True Then
                 VFD_com_open.Enabled = False
                 ' Set before the receive thread starts; close_port clears it before joining that
@@ -80,6 +80,7 @@ Partial Public Class start
 
                 receviving = False
                 open_success = 0
+                com_VFD.Close()
                 now_lab.Text = "Open Fail"
                 VFD_com_open.Enabled = True
                 Return
@@ -401,25 +402,30 @@ Partial Public Class start
         load_file.Filter = "File (*.bin)|*.bin|All File (*.*)|*.*"
 
         If load_file.ShowDialog = Windows.Forms.DialogResult.OK Then
-            Dim loadfile_stream As New FileStream(load_file.FileName, FileMode.Open, FileAccess.ReadWrite)
+            Dim loadfile_stream As New FileStream(load_file.FileName, FileMode.Open, FileAccess.Read)
             Dim load_reader As New BinaryReader(loadfile_stream)
             Dim temp As Byte = 0
 
             ' Skips the three leading zero bytes. A file under 7 bytes makes ReadByte throw
             ' EndOfStreamException, and a stored value past a box's item count makes SelectedIndex
-            ' throw.
-            loadfile_stream.Seek(3, SeekOrigin.Begin)
-            temp = load_reader.ReadByte
-            international_box.SelectedIndex = temp
-            temp = load_reader.ReadByte
-            Languagebox.SelectedIndex = temp
-            temp = load_reader.ReadByte
-            cmdbox.SelectedIndex = temp
-            temp = load_reader.ReadByte
-            baudrate_box.SelectedIndex = temp
+            ' throw. The error is shown, and the file is closed either way.
+            Try
+                loadfile_stream.Seek(3, SeekOrigin.Begin)
+                temp = load_reader.ReadByte
+                international_box.SelectedIndex = temp
+                temp = load_reader.ReadByte
+                Languagebox.SelectedIndex = temp
+                temp = load_reader.ReadByte
+                cmdbox.SelectedIndex = temp
+                temp = load_reader.ReadByte
+                baudrate_box.SelectedIndex = temp
 
-            load_reader.Close()
-            loadfile_stream.Close()
+            Catch ex As Exception
+                MessageBox.Show("Error:  " & ex.Message)
+            Finally
+                load_reader.Close()
+                loadfile_stream.Close()
+            End Try
         End If
     End Sub
 
@@ -522,13 +528,13 @@ Partial Public Class start
         End If
         If ASCII_Chk.Checked = True Then
             ' 2 line
-            If upper_msg.Text.Length > 20 Then
+            If System.Text.Encoding.Default.GetByteCount(upper_msg.Text) > 20 Then
                 MessageBox.Show("upper line length is over")
                 msg_send.Enabled = True
                 Return
             End If
 
-            If lower_msg.Text.Length > 20 Then
+            If System.Text.Encoding.Default.GetByteCount(lower_msg.Text) > 20 Then
                 MessageBox.Show("lower line length is over")
                 msg_send.Enabled = True
                 Return

@@ -744,7 +744,7 @@ Partial Public Class start
             Dim size As IO.FileStream
             Dim reader As IO.BinaryReader
 
-            size = New IO.FileStream(all_path, IO.FileMode.Open)
+            size = New IO.FileStream(all_path, IO.FileMode.Open, IO.FileAccess.Read)
 
             reader = New IO.BinaryReader(size)
             ' The stream is opened only to read the file length.
@@ -777,9 +777,9 @@ Partial Public Class start
 
         End If
 
-        ' The picked file name must have at least 22 characters or Substring throws. Only
-        ' characters 4 to 7 and 13 to 14 of it are compared with the device ID.
-        file_id = filename.Substring(0, 22)
+        ' A file name shorter than 22 characters is padded with spaces. Only characters 4 to 7
+        ' and 13 to 14 of it are compared with the device ID.
+        file_id = filename.PadRight(22).Substring(0, 22)
         no_mean = System.Text.Encoding.Default.GetBytes(file_id)
 
         ' With no device ID read, any file whose name has "21" at positions 13 and 14 (bytes 0x32,

@@ -56,7 +56,9 @@ Public Class DeviceTests
         Dim form = Ui.Open("PX-D100")
         Dim timeout = Ui.Reach(Of TextBox)(form, "SetTimeout")
         Ui.Click(form, "watchdog_start")
-        Assert.Equal({"Please type in number."}, Ui.Messages)
+        timeout.Text = "abc"
+        Ui.Click(form, "watchdog_start")
+        Assert.Equal({"Please type in number.", "Please type in number."}, Ui.Messages)
         timeout.Text = "256"
         Ui.Click(form, "watchdog_start")
         Assert.False(File.Exists("watchdog.txt"))

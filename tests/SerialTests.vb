@@ -90,6 +90,27 @@ Public Class SerialTests
     End Sub
 
     <Fact>
+    Public Sub OpeningAPortThatIsGoneFails()
+        ' A port that is listed at start and gone when it is opened, as an unplugged adapter.
+        Process.Start("ln", "-sf /tmp/norvavio-gone /dev/ttyUSB79").WaitForExit()
+        Try
+            Dim form = Ui.Open("PX-D100")
+            Ui.Reach(Of ComboBox)(form, "CBBox_IBT_comlist").SelectedItem = "/dev/ttyUSB79"
+            Ui.Click(form, "IBT_com_open")
+            Ui.Reach(Of ComboBox)(form, "listBox_com").SelectedItem = "/dev/ttyUSB79"
+            Ui.Click(form, "Button_rfid_com_open")
+            Assert.Equal({"opened fail ...", "opened fail ..."}, Ui.Messages)
+            Ui.Reach(Of ComboBox)(form, "VFD_com_list").SelectedItem = "/dev/ttyUSB79"
+            Ui.Click(form, "VFD_com_open")
+            Assert.Equal("Open Fail", Ui.Text(form, "now_lab"))
+            Assert.True(Ui.Find(Of Button)(form, "VFD_com_open").Enabled)
+            form.Close()
+        Finally
+            File.Delete("/dev/ttyUSB79")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub VfdOpensWithTheFirmwareVersionAndCloses()
         Dim form = OpenVfd("P4000 MB-4003")
         Assert.Empty(Ui.Messages)
@@ -143,6 +164,11 @@ Public Class SerialTests
         Ui.OnDialog = Ui.ChooseFile(Path.GetFullPath("VFD.bin"))
         Ui.Click(form, "cmd_load")
         Assert.Equal({2, 1, 1}, {international.SelectedIndex, command.SelectedIndex, baud.SelectedIndex})
+        File.WriteAllBytes("VFD.bin", New Byte() {0, 0, 0, 1})
+        Ui.OnDialog = Ui.ChooseFile(Path.GetFullPath("VFD.bin"))
+        Ui.Click(form, "cmd_load")
+        Assert.Equal(2, Ui.Messages.Count)
+        Assert.StartsWith("Error:  ", Ui.Messages(1))
         form.Close()
     End Sub
 
@@ -166,7 +192,9 @@ Public Class SerialTests
         Assert.Equal("JELLO", upper.Text.Trim())
         upper.Text = New String("x"c, 21)
         Ui.Click(form, "msg_send")
-        Assert.Equal({"upper line length is over"}, Ui.Messages)
+        upper.Text = New String(ChrW(&HE9), 20)
+        Ui.Click(form, "msg_send")
+        Assert.Equal({"upper line length is over", "upper line length is over"}, Ui.Messages)
         Ui.Click(form, "msg_default")
         Assert.Equal("  Dorvanex---System  ", upper.Text)
         form.Close()
@@ -237,7 +265,9 @@ Public Class SerialTests
         Ui.Click(form, "load_btn")
         Ui.OnDialog = Ui.ChooseFile(Firmware("FWV-4003-A03-21-202102.bin", 65025))
         Ui.Click(form, "load_btn")
-        Assert.Equal({"Device and Firmware incompatible", "File Over Range"}, Ui.Messages)
+        Ui.OnDialog = Ui.ChooseFile(Firmware("FWV-4003.bin", 1000))
+        Ui.Click(form, "load_btn")
+        Assert.Equal({"Device and Firmware incompatible", "File Over Range", "Device and Firmware incompatible"}, Ui.Messages)
         Assert.Equal("", Ui.Text(form, "file_route"))
         Assert.False(Ui.Find(Of Button)(form, "up_btn").Enabled)
         form.Close()

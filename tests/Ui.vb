@@ -35,6 +35,8 @@ Module Ui
     Function Start() As NorvaVio.start
         Messages.Clear()
         OnDialog = Nothing
+        ' As on Windows under a debugger: a control touched from another thread throws.
+        Control.CheckForIllegalCrossThreadCalls = True
         Watcher.Start()
         Dim form As New NorvaVio.start()
         form.Show()
