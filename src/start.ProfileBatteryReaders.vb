@@ -314,7 +314,7 @@ Partial Public Class start
 
 
     'IBT_open subroutine
-    Private Sub iButtonStart_Click(sender As System.Object, e As System.EventArgs) Handles IBT_com_open.Click
+    Private Sub IBT_com_open_Click(sender As System.Object, e As System.EventArgs) Handles IBT_com_open.Click
         com_IBT = New SerialPort(IBT_name, 9600, Parity.None, 8, StopBits.One)
         com_IBT.ReadTimeout = 5000 'Set timeout value to 5 seconds.
         Try
@@ -675,7 +675,7 @@ Partial Public Class start
         Return Incoming
     End Function
 
-    Private Sub Button_rfid_com_Click(sender As System.Object, e As System.EventArgs) Handles Button_rfid_com_open.Click
+    Private Sub Button_rfid_com_open_Click(sender As System.Object, e As System.EventArgs) Handles Button_rfid_com_open.Click
         com_RFID = New SerialPort(RFID_name, 19200, Parity.None, 8, StopBits.One)
         com_RFID.ReadTimeout = 5000 'Set timeout value to 5 seconds.
         Try

@@ -11,7 +11,7 @@ Partial Public Class start
     ''' Opens the chosen port, starts the receive thread and probes the selected device type with a
     ''' six-byte or one-byte command.
     ''' </summary>
-    Private Sub MSR_com_open_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VFD_com_open.Click
+    Private Sub VFD_com_open_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VFD_com_open.Click
         Dim read_cmd(5) As Byte
         read_cmd(0) = &H1C
         read_cmd(1) = &H29
@@ -23,8 +23,8 @@ Partial Public Class start
         Dim tempbuffer2() As Byte
         Dim out_str As String
         Dim temp_str As String
-        MSR_baud = Convert.ToInt32(VFD_Rate_Set.SelectedItem.ToString)
-        com_VFD = New SerialPort(com_VFD_name, MSR_baud, Parity.None, 8, StopBits.One)
+        VFD_baud = Convert.ToInt32(VFD_Rate_Set.SelectedItem.ToString)
+        com_VFD = New SerialPort(com_VFD_name, VFD_baud, Parity.None, 8, StopBits.One)
         Try
             com_VFD.Open()
             If chk_rts.Checked = True Then
@@ -194,7 +194,7 @@ Partial Public Class start
     ''' <summary>
     ''' The open button is enabled only after a port name is chosen.
     ''' </summary>
-    Private Sub MSR_com_list_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VFD_com_list.SelectedIndexChanged
+    Private Sub VFD_com_list_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VFD_com_list.SelectedIndexChanged
         com_VFD_name = VFD_com_list.SelectedItem.ToString
         VFD_com_open.Enabled = True
     End Sub
@@ -211,9 +211,9 @@ Partial Public Class start
         End If
     End Sub
 
-    Private Sub MSR_Rate_Set_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VFD_Rate_Set.SelectedIndexChanged
+    Private Sub VFD_Rate_Set_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VFD_Rate_Set.SelectedIndexChanged
         ' Also reread from the box when the port opens.
-        MSR_baud = Convert.ToInt32(VFD_Rate_Set.SelectedItem.ToString)
+        VFD_baud = Convert.ToInt32(VFD_Rate_Set.SelectedItem.ToString)
 
     End Sub
 
@@ -262,7 +262,7 @@ Partial Public Class start
         Delay(200)
 
     End Sub
-    Private Sub MSR_com_close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VFD_com_close.Click
+    Private Sub VFD_com_close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VFD_com_close.Click
         ' close_port resets the session state; the device, port and rate boxes are then unlocked
         ' for the next open.
         close_port()
@@ -273,7 +273,7 @@ Partial Public Class start
         scroll_chk.Enabled = False
     End Sub
 
-    Private Sub MSR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VFD.Click
+    Private Sub VFD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VFD.Click
 
     End Sub
     Private Sub send_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles send_btn.Click

@@ -49,12 +49,12 @@ Partial Public Class start
     Dim check_data(64) As Byte
     Dim check_ptr As Integer = 0
 
-    Dim MSR_baud As Integer = 0
+    Dim VFD_baud As Integer = 0
     Dim testByte As Byte = 0
 
     Dim fw_ver_title As String = "Device FW Version:   "
 
-#Region "for EMV MSR buff and flag"
+#Region "for VFD settings buff and flag"
     Dim pFont As Byte = 0
     Dim pType As Byte = 0
     Dim pRate As Byte = 0
