@@ -30,13 +30,11 @@ Partial Public Class start
     Public Sub LoadXML()
         'load xml file
         Dim Name_ReValue(100) As Byte
-        Dim ReturnValue As Byte
         Dim Ti As Integer
         Dim Vlab_Mark As String
-        Dim Strvalue As Integer
-        Dim btn_test As New Button
+        Dim field_id As Integer
 
-        ReturnValue = Initial_XML(Name_ReValue, 0, 1)
+        Initial_XML(Name_ReValue, 0, 1)
         Dim Enc = New System.Text.ASCIIEncoding
         Label15.Text = Label15.Text + Enc.GetString(Name_ReValue)
         For Ti = 0 To 50
@@ -49,70 +47,64 @@ Partial Public Class start
 
         'Dinput Doutput
         ReDim Name_ReValue(100)
-        ReturnValue = Initial_XML(Name_ReValue, 0, 600)
+        Initial_XML(Name_ReValue, 0, 600)
         Doutput.Text = ""
         ' The whole 101-byte buffer is decoded, so zero bytes after the value become NUL
         ' characters in the label text.
         Doutput.Text = Enc.GetString(Name_ReValue)
 
         ReDim Name_ReValue(100)
-        ReturnValue = Initial_XML(Name_ReValue, 0, 601)
+        Initial_XML(Name_ReValue, 0, 601)
         Dinput.Text = ""
         Dinput.Text = Enc.GetString(Name_ReValue)
 
         'IO_TYPE
         ReDim Name_ReValue(100)
-        ReturnValue = Initial_XML(Name_ReValue, 0, 2)
-        Dim Enc_IO_TYPE = New System.Text.ASCIIEncoding
-        IO_TYPE.Text = IO_TYPE.Text + Enc_IO_TYPE.GetString(Name_ReValue)
+        Initial_XML(Name_ReValue, 0, 2)
+        IO_TYPE.Text = IO_TYPE.Text + Enc.GetString(Name_ReValue)
         For Ti = 0 To 50
-            IO_TYPE.Text = IO_TYPE.Text + Enc_IO_TYPE.GetString(Name_ReValue, Ti, Ti)
+            IO_TYPE.Text = IO_TYPE.Text + Enc.GetString(Name_ReValue, Ti, Ti)
         Next
 
         'FCashdrw
         ReDim Name_ReValue(100)
-        ReturnValue = Initial_XML(Name_ReValue, 0, 5)
-        Dim Enc_Name5 = New System.Text.ASCIIEncoding
-        FCashdrw.Text = FCashdrw.Text + Enc_Name5.GetString(Name_ReValue)
+        Initial_XML(Name_ReValue, 0, 5)
+        FCashdrw.Text = FCashdrw.Text + Enc.GetString(Name_ReValue)
         For Ti = 0 To 50
-            FCashdrw.Text = FCashdrw.Text + Enc_Name5.GetString(Name_ReValue, Ti, Ti)
+            FCashdrw.Text = FCashdrw.Text + Enc.GetString(Name_ReValue, Ti, Ti)
         Next
 
         'Label13
         ReDim Name_ReValue(100)
-        ReturnValue = Initial_XML(Name_ReValue, 0, 52)
-        Dim Enc_Name13 = New System.Text.ASCIIEncoding
-        Label13.Text = Label13.Text + Enc_Name13.GetString(Name_ReValue)
+        Initial_XML(Name_ReValue, 0, 52)
+        Label13.Text = Label13.Text + Enc.GetString(Name_ReValue)
         For Ti = 0 To 50
-            Label13.Text = Label13.Text + Enc_Name13.GetString(Name_ReValue, Ti, Ti)
+            Label13.Text = Label13.Text + Enc.GetString(Name_ReValue, Ti, Ti)
         Next
 
         'Hchip
         ReDim Name_ReValue(100)
-        ReturnValue = Initial_XML(Name_ReValue, 0, 400)
-        Dim Enc_Hchip = New System.Text.ASCIIEncoding
-        Hchip.Text = Hchip.Text + Enc_Hchip.GetString(Name_ReValue)
+        Initial_XML(Name_ReValue, 0, 400)
+        Hchip.Text = Hchip.Text + Enc.GetString(Name_ReValue)
         For Ti = 0 To 50
-            Hchip.Text = Hchip.Text + Enc_Hchip.GetString(Name_ReValue, Ti, Ti)
+            Hchip.Text = Hchip.Text + Enc.GetString(Name_ReValue, Ti, Ti)
         Next
 
         'Fwatch
         ReDim Name_ReValue(100)
-        ReturnValue = Initial_XML(Name_ReValue, 0, 53)
-        Dim Enc_Fwatch = New System.Text.ASCIIEncoding
-        Fwatch.Text = Fwatch.Text + Enc_Fwatch.GetString(Name_ReValue)
+        Initial_XML(Name_ReValue, 0, 53)
+        Fwatch.Text = Fwatch.Text + Enc.GetString(Name_ReValue)
         For Ti = 0 To 50
-            Fwatch.Text = Fwatch.Text + Enc_Fwatch.GetString(Name_ReValue, Ti, Ti)
+            Fwatch.Text = Fwatch.Text + Enc.GetString(Name_ReValue, Ti, Ti)
         Next
 
         'WDT_EN
         Dim WDT_EN As String = ""
         ReDim Name_ReValue(100)
-        ReturnValue = Initial_XML(Name_ReValue, 0, 56)
-        Dim Enc_WDT_En = New System.Text.ASCIIEncoding
-        WDT_EN = WDT_EN + Enc_WDT_En.GetString(Name_ReValue)
+        Initial_XML(Name_ReValue, 0, 56)
+        WDT_EN = WDT_EN + Enc.GetString(Name_ReValue)
         For Ti = 0 To 1
-            WDT_EN = WDT_EN + Enc_WDT_En.GetString(Name_ReValue, Ti, Ti)
+            WDT_EN = WDT_EN + Enc.GetString(Name_ReValue, Ti, Ti)
         Next
         ' Only the first character decides. "N" disables the watchdog group, and anything else,
         ' including an empty value, enables it.
@@ -125,22 +117,20 @@ Partial Public Class start
 
         Battery_ControlFlag = ""
         ReDim Name_ReValue(100)
-        ReturnValue = Initial_XML(Name_ReValue, 0, 57)
-        Dim Enc_Battery = New System.Text.ASCIIEncoding
-        Battery_ControlFlag = Battery_ControlFlag + Enc_WDT_En.GetString(Name_ReValue)
+        Initial_XML(Name_ReValue, 0, 57)
+        Battery_ControlFlag = Battery_ControlFlag + Enc.GetString(Name_ReValue)
         For Ti = 0 To 50
-            Battery_ControlFlag = Battery_ControlFlag + Enc_Battery.GetString(Name_ReValue, Ti, Ti)
+            Battery_ControlFlag = Battery_ControlFlag + Enc.GetString(Name_ReValue, Ti, Ti)
         Next
         ' Only the first character of the battery setting is kept as the flag.
         Battery_ControlFlag = Microsoft.VisualBasic.Left(Battery_ControlFlag, 1)
 
         IButton_ControlFlag = ""
         ReDim Name_ReValue(100)
-        ReturnValue = Initial_XML(Name_ReValue, 0, 58)
-        Dim Enc_IButton = New System.Text.ASCIIEncoding
-        IButton_ControlFlag = IButton_ControlFlag + Enc_WDT_En.GetString(Name_ReValue)
+        Initial_XML(Name_ReValue, 0, 58)
+        IButton_ControlFlag = IButton_ControlFlag + Enc.GetString(Name_ReValue)
         For Ti = 0 To 50
-            IButton_ControlFlag = IButton_ControlFlag + Enc_IButton.GetString(Name_ReValue, Ti, Ti)
+            IButton_ControlFlag = IButton_ControlFlag + Enc.GetString(Name_ReValue, Ti, Ti)
         Next
         ' Only the first character of the iButton setting is kept as the flag.
         IButton_ControlFlag = Microsoft.VisualBasic.Left(IButton_ControlFlag, 1)
@@ -150,14 +140,13 @@ Partial Public Class start
         ReDim Name_ReValue(100)
         Dim jj As Integer
         For jj = 0 To 9
-            Strvalue = 451 + jj
-            ReturnValue = Initial_XML(Name_ReValue, 0, Strvalue)
-            Dim Enc_Label = New System.Text.ASCIIEncoding
+            field_id = 451 + jj
+            Initial_XML(Name_ReValue, 0, field_id)
             For Ti = 0 To 50
                 ' The extra Ti + 1 below, together with the loop step, reads only the even offsets
                 ' 0, 2, 4 and so on, so every other byte is kept. A zero at an even offset ends
                 ' the label, and that zero is appended before the check.
-                Vlab_Mark = Vlab_Mark + Enc_Fwatch.GetString(Name_ReValue, Ti, 1)
+                Vlab_Mark = Vlab_Mark + Enc.GetString(Name_ReValue, Ti, 1)
                 If Name_ReValue(Ti) = 0 Then Exit For
                 Ti = Ti + 1
             Next
@@ -177,11 +166,10 @@ Partial Public Class start
 
 
         For jj = 0 To 2
-            Strvalue = 470 + jj
-            ReturnValue = Initial_XML(Name_ReValue, 0, Strvalue)
-            Dim Enc_Label = New System.Text.ASCIIEncoding
+            field_id = 470 + jj
+            Initial_XML(Name_ReValue, 0, field_id)
             For Ti = 0 To 50
-                Vlab_Mark = Vlab_Mark + Enc_Fwatch.GetString(Name_ReValue, Ti, 1)
+                Vlab_Mark = Vlab_Mark + Enc.GetString(Name_ReValue, Ti, 1)
                 If Name_ReValue(Ti) = 0 Then Exit For
                 Ti = Ti + 1
             Next
@@ -194,11 +182,10 @@ Partial Public Class start
         T_CPU3.Text = str_label(2)
 
         For jj = 0 To 1
-            Strvalue = 480 + jj
-            ReturnValue = Initial_XML(Name_ReValue, 0, Strvalue)
-            Dim Enc_Label = New System.Text.ASCIIEncoding
+            field_id = 480 + jj
+            Initial_XML(Name_ReValue, 0, field_id)
             For Ti = 0 To 50
-                Vlab_Mark = Vlab_Mark + Enc_Fwatch.GetString(Name_ReValue, Ti, 1)
+                Vlab_Mark = Vlab_Mark + Enc.GetString(Name_ReValue, Ti, 1)
                 If Name_ReValue(Ti) = 0 Then Exit For
                 Ti = Ti + 1
             Next

@@ -595,39 +595,22 @@ Partial Public Class start
 
         ' VB array bounds are inclusive, so this buffer holds 101 bytes (indices 0 to 100).
         Dim ByteRead(100) As Byte
-        Dim Ident As Integer
         Dim GetString As ASCIIEncoding
-        Dim GetString1 As ASCIIEncoding
-        Dim GetString2 As ASCIIEncoding
-        Dim GetString3 As ASCIIEncoding
-        Dim GetString4 As ASCIIEncoding
-        Dim GetString5 As ASCIIEncoding
-        Dim GetString6 As ASCIIEncoding
-        Dim CIn As Integer
-        Dim str() As String
-        Dim Get_String As String
+        Dim field_id As Integer
         Dim j As Integer
         Dim LNUM As Integer
-        Dim btn_a As Button
-        Dim Res As Byte
-        btn_a = New Button
 
         Dim i As Integer
-        Dim GetString7 As ASCIIEncoding
-        Dim VFD_Lab(9) As String ' Used for VFD
+        Dim str_label(9) As String
 
 
-        Dim dataStr, dataStr1, dataStr2 As String
-        Dim dataStr4 As String
-        Dim dataStr5 As String
-        Dim dataStr6 As String
-        Dim dataStr7 As String
+        Dim dataStr As String
 
 
         Label15.Text = ""
 
         ' The third argument selects which profile field is read into the buffer.
-        Dim ReadReault = extern_dll.Initial_XML(ByteRead, 0, 1)
+        extern_dll.Initial_XML(ByteRead, 0, 1)
 
         GetString = New ASCIIEncoding
 
@@ -647,14 +630,14 @@ Partial Public Class start
         ReDim ByteRead(100)
 
 
-        ReadReault = extern_dll.Initial_XML(ByteRead, 0, 600)
+        extern_dll.Initial_XML(ByteRead, 0, 600)
         Doutput.Text = ""
         Doutput.Text = GetString.GetString(ByteRead)
 
 
 
         ReDim ByteRead(100)
-        ReadReault = extern_dll.Initial_XML(ByteRead, 0, 601)
+        extern_dll.Initial_XML(ByteRead, 0, 601)
 
         Dinput.Text = ""
         Dinput.Text = GetString.GetString(ByteRead)
@@ -664,16 +647,15 @@ Partial Public Class start
         IO_TYPE.Text = ""
 
         ReDim ByteRead(100)
-        ReadReault = extern_dll.Initial_XML(ByteRead, 0, 2)
+        extern_dll.Initial_XML(ByteRead, 0, 2)
 
-        GetString1 = New ASCIIEncoding
 
-        IO_TYPE.Text = IO_TYPE.Text + GetString1.GetString(ByteRead)
+        IO_TYPE.Text = IO_TYPE.Text + GetString.GetString(ByteRead)
         j = 0
 
         Do
 
-            IO_TYPE.Text = IO_TYPE.Text + GetString1.GetString(ByteRead, j, j)
+            IO_TYPE.Text = IO_TYPE.Text + GetString.GetString(ByteRead, j, j)
             j = j + 1
 
         Loop Until j > &H32
@@ -681,15 +663,14 @@ Partial Public Class start
         FCashdrw.Text = ""
 
         ReDim ByteRead(100)
-        ReadReault = extern_dll.Initial_XML(ByteRead, 0, 5)
+        extern_dll.Initial_XML(ByteRead, 0, 5)
 
-        GetString2 = New ASCIIEncoding
-        FCashdrw.Text = FCashdrw.Text + GetString2.GetString(ByteRead)
+        FCashdrw.Text = FCashdrw.Text + GetString.GetString(ByteRead)
         j = 0
 
         Do
 
-            FCashdrw.Text = FCashdrw.Text + GetString2.GetString(ByteRead, j, j)
+            FCashdrw.Text = FCashdrw.Text + GetString.GetString(ByteRead, j, j)
             j = j + 1
 
         Loop Until j > &H32
@@ -697,15 +678,14 @@ Partial Public Class start
         Label13.Text = ""
 
         ReDim ByteRead(100)
-        ReadReault = extern_dll.Initial_XML(ByteRead, 0, &H34)
+        extern_dll.Initial_XML(ByteRead, 0, &H34)
 
-        GetString3 = New ASCIIEncoding
-        Label13.Text = Label13.Text + GetString3.GetString(ByteRead)
+        Label13.Text = Label13.Text + GetString.GetString(ByteRead)
         j = 0
 
         Do
 
-            Label13.Text = Label13.Text + GetString3.GetString(ByteRead, j, j)
+            Label13.Text = Label13.Text + GetString.GetString(ByteRead, j, j)
             j = j + 1
 
         Loop Until j > &H32
@@ -714,15 +694,14 @@ Partial Public Class start
         Hchip.Text = ""
 
         ReDim ByteRead(100)
-        ReadReault = extern_dll.Initial_XML(ByteRead, 0, &H36)
+        extern_dll.Initial_XML(ByteRead, 0, &H36)
 
-        GetString4 = New ASCIIEncoding
-        Hchip.Text = Hchip.Text + GetString4.GetString(ByteRead)
+        Hchip.Text = Hchip.Text + GetString.GetString(ByteRead)
         j = 0
 
         Do
 
-            Hchip.Text = Hchip.Text + GetString4.GetString(ByteRead, j, j)
+            Hchip.Text = Hchip.Text + GetString.GetString(ByteRead, j, j)
             j = j + 1
 
         Loop Until j > &H32
@@ -730,15 +709,14 @@ Partial Public Class start
         Fwatch.Text = ""
 
         ReDim ByteRead(100)
-        ReadReault = extern_dll.Initial_XML(ByteRead, 0, &H35)
+        extern_dll.Initial_XML(ByteRead, 0, &H35)
 
-        GetString5 = New ASCIIEncoding
-        Fwatch.Text = Fwatch.Text + GetString5.GetString(ByteRead)
+        Fwatch.Text = Fwatch.Text + GetString.GetString(ByteRead)
         j = 0
 
         Do
 
-            Fwatch.Text = Fwatch.Text + GetString5.GetString(ByteRead, j, j)
+            Fwatch.Text = Fwatch.Text + GetString.GetString(ByteRead, j, j)
             j = j + 1
 
         Loop Until j > &H32
@@ -746,15 +724,14 @@ Partial Public Class start
         IC = ""
 
         ReDim ByteRead(100)
-        ReadReault = extern_dll.Initial_XML(ByteRead, 0, &H38)
+        extern_dll.Initial_XML(ByteRead, 0, &H38)
 
-        GetString6 = New ASCIIEncoding
-        IC = IC + GetString6.GetString(ByteRead)
+        IC = IC + GetString.GetString(ByteRead)
         j = 0
 
         Do
 
-            IC = IC + GetString6.GetString(ByteRead, j, j)
+            IC = IC + GetString.GetString(ByteRead, j, j)
             j = j + 1
 
         Loop Until j > &H32
@@ -770,15 +747,14 @@ Partial Public Class start
         Battery_ControlFlag = ""
 
         ReDim ByteRead(100)
-        ReadReault = extern_dll.Initial_XML(ByteRead, 0, &H39)
+        extern_dll.Initial_XML(ByteRead, 0, &H39)
 
-        GetString7 = New ASCIIEncoding
-        Battery_ControlFlag = Battery_ControlFlag + GetString6.GetString(ByteRead)
+        Battery_ControlFlag = Battery_ControlFlag + GetString.GetString(ByteRead)
         j = 0
 
         Do
 
-            Battery_ControlFlag = Battery_ControlFlag + GetString7.GetString(ByteRead, j, j)
+            Battery_ControlFlag = Battery_ControlFlag + GetString.GetString(ByteRead, j, j)
             j = j + 1
 
         Loop Until j > &H32
@@ -789,34 +765,31 @@ Partial Public Class start
         IButton_ControlFlag = ""
 
         ReDim ByteRead(100)
-        ReadReault = extern_dll.Initial_XML(ByteRead, 0, &H3A)
+        extern_dll.Initial_XML(ByteRead, 0, &H3A)
 
-        GetString7 = New ASCIIEncoding
-        IButton_ControlFlag = IButton_ControlFlag + GetString6.GetString(ByteRead)
+        IButton_ControlFlag = IButton_ControlFlag + GetString.GetString(ByteRead)
         j = 0
 
         Do
 
-            IButton_ControlFlag = IButton_ControlFlag + GetString7.GetString(ByteRead, j, j)
+            IButton_ControlFlag = IButton_ControlFlag + GetString.GetString(ByteRead, j, j)
             j = j + 1
 
         Loop Until j > &H32
         IButton_ControlFlag = Microsoft.VisualBasic.Left(IButton_ControlFlag, 1)
 
-        'Get Vfd LAbel
-        Dim str1 As ASCIIEncoding
+        'Get Voltage Labels
 
         dataStr = ""
         ReDim ByteRead(100)
 
         LNUM = 0
 
-        ' Ten fields, CIn 451 to 460, fill VFD_Lab(0) to VFD_Lab(9). The array is then reused as
+        ' Ten fields, field_id 451 to 460, fill str_label(0) to str_label(9). The array is then reused as
         ' scratch for the CPU and fan labels.
         Do
-            CIn = 451 + LNUM
-            ReadReault = extern_dll.Initial_XML(ByteRead, 0, CIn)
-            str1 = New ASCIIEncoding
+            field_id = 451 + LNUM
+            extern_dll.Initial_XML(ByteRead, 0, field_id)
             i = 0
             ' Only even-indexed bytes are read, two bytes per character with the low byte first.
             ' For example, bytes 41 00 42 00 00 00 give "A" and "B", then the zero at index 4 is
@@ -824,7 +797,7 @@ Partial Public Class start
             ' 26 bytes (indices 0 to 50) are read.
             Do
 
-                dataStr = dataStr + GetString5.GetString(ByteRead, i, 1)
+                dataStr = dataStr + GetString.GetString(ByteRead, i, 1)
                 If ByteRead(i) = 0 Then
                     Exit Do
                 End If
@@ -834,32 +807,30 @@ Partial Public Class start
 
             Loop Until i > 50
 
-            VFD_Lab(LNUM) = dataStr
+            str_label(LNUM) = dataStr
             dataStr = ""
             LNUM = LNUM + 1
         Loop Until LNUM > 9
-        Vlab1.Text = VFD_Lab(0)
-        Vlab2.Text = VFD_Lab(1)
-        Vlab3.Text = VFD_Lab(2)
-        Vlab4.Text = VFD_Lab(3)
-        Vlab5.Text = VFD_Lab(4)
-        Vlab6.Text = VFD_Lab(5)
-        Vlab7.Text = VFD_Lab(6)
-        Vlab8.Text = VFD_Lab(7)
-        Vlab9.Text = VFD_Lab(8)
+        Vlab1.Text = str_label(0)
+        Vlab2.Text = str_label(1)
+        Vlab3.Text = str_label(2)
+        Vlab4.Text = str_label(3)
+        Vlab5.Text = str_label(4)
+        Vlab6.Text = str_label(5)
+        Vlab7.Text = str_label(6)
+        Vlab8.Text = str_label(7)
+        Vlab9.Text = str_label(8)
 
         LNUM = 0
 
-        ' CIn 470 to 472 go to T_CPU1 to T_CPU3.
+        ' field_id 470 to 472 go to T_CPU1 to T_CPU3.
         Do
-            CIn = 470 + LNUM
-            ReadReault = extern_dll.Initial_XML(ByteRead, 0, CIn)
-            Dim str2 As ASCIIEncoding
-            str2 = New ASCIIEncoding
+            field_id = 470 + LNUM
+            extern_dll.Initial_XML(ByteRead, 0, field_id)
             i = 0
             Do
 
-                dataStr = dataStr + GetString5.GetString(ByteRead, i, 1)
+                dataStr = dataStr + GetString.GetString(ByteRead, i, 1)
                 If ByteRead(i) = 0 Then
                     Exit Do
                 End If
@@ -869,25 +840,23 @@ Partial Public Class start
 
             Loop Until i > 50
 
-            VFD_Lab(LNUM) = dataStr
+            str_label(LNUM) = dataStr
             dataStr = ""
             LNUM = LNUM + 1
         Loop Until LNUM > 2
-        T_CPU1.Text = VFD_Lab(0)
-        T_CPU2.Text = VFD_Lab(1)
-        T_CPU3.Text = VFD_Lab(2)
+        T_CPU1.Text = str_label(0)
+        T_CPU2.Text = str_label(1)
+        T_CPU3.Text = str_label(2)
         LNUM = 0
 
-        ' CIn 480 and 481 go to FAN1 and FAN2.
+        ' field_id 480 and 481 go to FAN1 and FAN2.
         Do
-            CIn = 480 + LNUM
-            ReadReault = extern_dll.Initial_XML(ByteRead, 0, CIn)
-            Dim str3 As ASCIIEncoding
-            str3 = New ASCIIEncoding
+            field_id = 480 + LNUM
+            extern_dll.Initial_XML(ByteRead, 0, field_id)
             i = 0
             Do
 
-                dataStr = dataStr + GetString5.GetString(ByteRead, i, 1)
+                dataStr = dataStr + GetString.GetString(ByteRead, i, 1)
                 If ByteRead(i) = 0 Then
                     Exit Do
                 End If
@@ -897,12 +866,12 @@ Partial Public Class start
 
             Loop Until i > 50
 
-            VFD_Lab(LNUM) = dataStr
+            str_label(LNUM) = dataStr
             dataStr = ""
             LNUM = LNUM + 1
         Loop Until LNUM > 1
-        FAN1.Text = VFD_Lab(0)
-        FAN2.Text = VFD_Lab(1)
+        FAN1.Text = str_label(0)
+        FAN2.Text = str_label(1)
 
         ' Must run after every field above is read. It tests IO_TYPE, FCashdrw, Fwatch, Hchip,
         ' Label13 and Battery_ControlFlag, and it rewrites several of them to display text.
