@@ -594,8 +594,8 @@ Partial Public Class start
         ' The frame is 12 bytes: 0x1B 0x26, then 1, first code, last code, then seven row bytes.
         ' First and last code are the same, so exactly one character is defined. theData has 13
         ' slots, and the last is not sent.
-        theData(0) = AscW(Chr(&H1B))
-        theData(1) = AscW(Chr(&H26))
+        theData(0) = &H1B
+        theData(1) = &H26
         theData(2) = 1
         theData(3) = HexStringToByte(charid.Text)
         theData(4) = HexStringToByte(charid.Text)
@@ -613,16 +613,16 @@ Partial Public Class start
         Dim theData(3) As Byte
         ' 0x1B 0x25 followed by 1 here, or by 0 in Char_cancel_Click, switches the custom set on
         ' or off. Only the first 3 of the 4 bytes are sent.
-        theData(0) = AscW(Chr(&H1B))
-        theData(1) = AscW(Chr(&H25))
-        theData(2) = AscW(Chr(&H1))
+        theData(0) = &H1B
+        theData(1) = &H25
+        theData(2) = &H1
         com_VFD.Write(theData, 0, 3)
     End Sub
 
     Private Sub Char_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Char_cancel.Click
         Dim theData(3) As Byte
-        theData(0) = AscW(Chr(&H1B))
-        theData(1) = AscW(Chr(&H25))
+        theData(0) = &H1B
+        theData(1) = &H25
         theData(2) = 0
         com_VFD.Write(theData, 0, 3)
     End Sub
@@ -719,7 +719,7 @@ Partial Public Class start
         Dim tmp_list2, temp2 As String
         Dim dev_file, file_id As String
         Dim bytes As Integer = 0
-        Dim no_mean() As Byte
+        Dim file_id_bytes() As Byte
         dev_file = String.Empty
         file_id = String.Empty
 
@@ -741,16 +741,14 @@ Partial Public Class start
 
             all_path = fd.FileName
             filename = IO.Path.GetFileName(fd.FileName)
-            Dim size As IO.FileStream
-            Dim reader As IO.BinaryReader
+            Dim file_stream As IO.FileStream
 
-            size = New IO.FileStream(all_path, IO.FileMode.Open, IO.FileAccess.Read)
+            file_stream = New IO.FileStream(all_path, IO.FileMode.Open, IO.FileAccess.Read)
 
-            reader = New IO.BinaryReader(size)
             ' The stream is opened only to read the file length.
-            bytes = size.Length
+            bytes = file_stream.Length
 
-            size.Close()
+            file_stream.Close()
         Else
             check_type = &H0
             check_ptr = &H0
@@ -780,14 +778,14 @@ Partial Public Class start
         ' A file name shorter than 22 characters is padded with spaces. Only characters 4 to 7
         ' and 13 to 14 of it are compared with the device ID.
         file_id = filename.PadRight(22).Substring(0, 22)
-        no_mean = System.Text.Encoding.Default.GetBytes(file_id)
+        file_id_bytes = System.Text.Encoding.Default.GetBytes(file_id)
 
         ' With no device ID read, any file whose name has "21" at positions 13 and 14 (bytes 0x32,
         ' 0x31) is refused. All other names pass.
         If String.IsNullOrEmpty(dev_file) Then
 
 
-            If no_mean(13) = &H32 And no_mean(14) = &H31 Then
+            If file_id_bytes(13) = &H32 And file_id_bytes(14) = &H31 Then
                 MessageBox.Show("Device and Firmware incompatible")
                 Return
             End If

@@ -346,7 +346,6 @@ Partial Public Class start
     Private Sub cmd_save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_save.Click
         Dim save_file As New SaveFileDialog
         Dim file_exist As Boolean
-        Dim file_list As New List(Of String)
         save_file.FileName = "VFD.bin"
         file_exist = False
 
@@ -397,7 +396,6 @@ Partial Public Class start
 
     Private Sub cmd_load_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_load.Click
         Dim load_file As New OpenFileDialog
-        Dim file_list As New List(Of String)
         load_file.FileName = "VFD.bin"
         load_file.Filter = "File (*.bin)|*.bin|All File (*.*)|*.*"
 
@@ -431,37 +429,31 @@ Partial Public Class start
 
     Private Function UnicodeStringToBytes(ByVal str As String) As Byte()
         ' UTF-16 little-endian, two bytes per character.
-        Dim bytes As Byte() = System.Text.Encoding.Unicode.GetBytes(str)
-        Return bytes
+        Return System.Text.Encoding.Unicode.GetBytes(str)
     End Function
 
     Public Function HexStringToByteArray(ByVal hex As String) As Byte()
-        Dim byteResult As Byte()
         hex = hex.Replace(" ", "")
 
-        ' Length is half the digit count; i is always even, so i / 2 is an exact index.
-        Dim bytes((CType(hex.Length, Double) / 2) - 1) As Byte
+        ' Length is half the digit count; i is always even, so i \ 2 is an exact index.
+        Dim bytes((hex.Length / 2) - 1) As Byte
         Dim i As Integer = 0
         ' An odd number of digits throws at the last pair, because Substring(i, 2) runs past the
         ' end. "1C1A" gives two bytes, &H1C and &H1A.
         Do While (i <= (hex.Length - 1))
-            bytes(CType(CType(i, Double) / 2, Integer)) = Convert.ToByte(hex.Substring(i, 2), 16)
+            bytes(i \ 2) = Convert.ToByte(hex.Substring(i, 2), 16)
             i = (i + 2)
         Loop
-        byteResult = bytes
-        Return byteResult
+        Return bytes
     End Function
 
     Public Function HexStringToByte(ByVal hex As String) As Byte
-        Dim Result As Byte = 0
         hex = hex.Replace(" ", "")
         ' Spaces are stripped first; more than two significant digits, or a value over FF, throws.
-        Result = Convert.ToByte(hex, 16)
-        Return Result
+        Return Convert.ToByte(hex, 16)
     End Function
 
     Public Function ASCII_To_Hex(ByVal ascii As String) As String
-        Dim result As String
         Dim sb As New StringBuilder()
         Dim byStr() As Byte = System.Text.Encoding.UTF8.GetBytes(ascii)
 
@@ -470,8 +462,7 @@ Partial Public Class start
             sb.Append(String.Format("{0:x2}", b))
         Next
 
-        result = sb.ToString()
-        Return result
+        Return sb.ToString()
     End Function
 
     Function HEX2ASCII(ByVal hex As String) As String
